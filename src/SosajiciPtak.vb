@@ -47,7 +47,7 @@ Public Class SosajiciPtak
     End Sub
 
     Private Sub btnOtevrit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOtevrit.Click
-        dlgOtevrit.ShowDialog()
+        If dlgOtevrit.ShowDialog() <> DialogResult.OK Then Return
         If Not String.IsNullOrEmpty(dlgOtevrit.FileName) Then ptak.Load(dlgOtevrit.FileName)
     End Sub
 End Class

@@ -123,5 +123,12 @@ Public Class SosajiciPtakTests
         End Using
         Assert.Equal(file, Form.dlgOtevrit.FileName)
         Assert.Equal(New Size(7, 5), Form.ptak.Image.Size)
+
+        ' Cancelled after a choice, the dialog still holds the old file name: that picture must not come back.
+        Form.btnReset.PerformClick()
+        Using WhenModal(Sub(dialog) dialog.Close())
+            Form.btnOtevrit.PerformClick()
+        End Using
+        Assert.Same(Form.ptak1.Image, Form.ptak.Image)
     End Sub
 End Class
